@@ -29,7 +29,12 @@ Module Module1
         End If
 
         Try
-            System.Diagnostics.Process.Start(url)
+            ' Mono の Process.Start(url) は http のアドレスを開けないため、Unix では xdg-open に渡す
+            If url <> "" AndAlso System.Environment.OSVersion.Platform = System.PlatformID.Unix Then
+                System.Diagnostics.Process.Start("xdg-open", url)
+            Else
+                System.Diagnostics.Process.Start(url)
+            End If
         Catch ex As Exception
             MsgBox(ex.Message)
             Exit Sub
