@@ -55,6 +55,7 @@ Public Class Form2
             OpenLocation(DLURL)
 
         End If
+        objWC.Dispose()
 
     End Sub
 

@@ -15,9 +15,10 @@ Module Module1
 
         Dim target As System.Uri = Nothing
 
-        ' Only absolute http or https addresses are passed on, and anything else returns silently.
-        ' An empty address skips this check and goes straight to Process.Start. Any error from it
-        ' is shown in a message box instead of thrown.
+        ' Only absolute http or https addresses are passed on, and anything else, an empty address
+        ' too, returns silently. Any error from Process.Start is shown in a message box instead of
+        ' thrown.
+        If url = "" Then Exit Sub
         If url <> "" Then
             'http/https のアドレスのみブラウザで開く
             If Not System.Uri.TryCreate(url, System.UriKind.Absolute, target) OrElse _
@@ -30,7 +31,7 @@ Module Module1
 
         Try
             ' Mono の Process.Start(url) は http のアドレスを開けないため、Unix では xdg-open に渡す
-            If url <> "" AndAlso System.Environment.OSVersion.Platform = System.PlatformID.Unix Then
+            If System.Environment.OSVersion.Platform = System.PlatformID.Unix Then
                 System.Diagnostics.Process.Start("xdg-open", url)
             Else
                 System.Diagnostics.Process.Start(url)

@@ -75,8 +75,7 @@ Public Class AdWindowTests
     Public Sub OnlyAbsoluteHttpAddressesOpen()
         OpenLocation("http://")
         OpenLocation("ftp://files.example/tool.zip")
-        ' 空のアドレスは Process.Start のエラーをメッセージで出す
-        Answer(AddressOf Dismiss)
+        ' 空のアドレス（ポップアップ未設定で閉じるときなど）は何も開かず、メッセージも出さない
         OpenLocation("")
         OpenLocation("https://ok.example/a b")
         Assert.Equal({"https://ok.example/a%20b"}, Opened(1))
