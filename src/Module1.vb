@@ -18,16 +18,13 @@ Module Module1
         ' Only absolute http or https addresses are passed on, and anything else, an empty address
         ' too, returns silently. Any error from Process.Start is shown in a message box instead of
         ' thrown.
-        If url = "" Then Exit Sub
-        If url <> "" Then
-            'http/https のアドレスのみブラウザで開く
-            If Not System.Uri.TryCreate(url, System.UriKind.Absolute, target) OrElse _
-                Not (target.Scheme = System.Uri.UriSchemeHttp OrElse target.Scheme = System.Uri.UriSchemeHttps) Then
-                Exit Sub
-            End If
-            ' AbsoluteUri passes on the parsed, escaped form rather than the raw text.
-            url = target.AbsoluteUri
+        'http/https のアドレスのみブラウザで開く
+        If Not System.Uri.TryCreate(url, System.UriKind.Absolute, target) OrElse _
+            Not (target.Scheme = System.Uri.UriSchemeHttp OrElse target.Scheme = System.Uri.UriSchemeHttps) Then
+            Exit Sub
         End If
+        ' AbsoluteUri passes on the parsed, escaped form rather than the raw text.
+        url = target.AbsoluteUri
 
         Try
             ' Mono の Process.Start(url) は http のアドレスを開けないため、Unix では xdg-open に渡す

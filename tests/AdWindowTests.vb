@@ -19,7 +19,7 @@ Public Class AdWindowTests
         Using picture As New Drawing.Bitmap(3, 2)
             picture.Save(SaveDir & "\ListDokan.png", Drawing.Imaging.ImageFormat.Png)
         End Using
-        Dim ad As Form2 = ShowAd("#@[txtAdTitle:広告タイトル]@#@[txtAdText:広告の本文]@#@[txtPopupURL:http://]@")
+        Dim ad As Form2 = ShowAd("#@[txtAdTitle:広告タイトル]@#@[txtAdText:広告の本文]@")
         Assert.Equal(New Drawing.Size(3, 2), ad.pctAdImage.Image.Size)
         Assert.Equal("広告タイトル", ad.rtxtTitle.Text)
         Assert.Equal("広告の本文", ad.rtxtAdText.Text)
@@ -27,7 +27,7 @@ Public Class AdWindowTests
 
     <Fact>
     Public Sub ButtonsOpenTheirAddresses()
-        Dim ad As Form2 = ShowAd("#@[txtOsusumeURL:http://osusume.example/]@#@[txtAdURL:https://ad.example/page]@#@[txtPopupURL:http://]@")
+        Dim ad As Form2 = ShowAd("#@[txtOsusumeURL:http://osusume.example/]@#@[txtAdURL:https://ad.example/page]@")
         ad.BtnOsusume.PerformClick()
         Opened(1)
         ad.btnAdURL.PerformClick()
@@ -39,7 +39,7 @@ Public Class AdWindowTests
 
     <Fact>
     Public Sub DownloadOpensTheAddressOrSavesTheFile()
-        ShowAd("#@[txtDownloadURL:http://dl.example/tool.zip]@#@[rdoOpenURL:True]@#@[txtPopupURL:http://]@").btnDownload.PerformClick()
+        ShowAd("#@[txtDownloadURL:http://dl.example/tool.zip]@#@[rdoOpenURL:True]@").btnDownload.PerformClick()
         Assert.Equal({"http://dl.example/tool.zip"}, Opened(1))
 
         Dim free As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
@@ -55,7 +55,7 @@ Public Class AdWindowTests
                                              request.Response.OutputStream.Write(body, 0, body.Length)
                                              request.Response.Close()
                                          End Sub)
-            WriteToIniFile("#@[txtDownloadURL:http://127.0.0.1:" & port & "/files/tool.zip]@#@[rdoOpenURL:False]@#@[txtPopupURL:http://]@")
+            WriteToIniFile("#@[txtDownloadURL:http://127.0.0.1:" & port & "/files/tool.zip]@#@[rdoOpenURL:False]@")
             Answer(AddressOf Accept)
             Forms.Form2.btnDownload.PerformClick()
             serve.Wait(5000)
