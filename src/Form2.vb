@@ -69,12 +69,10 @@ Public Class Form2
 
     Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        Dim ImageFilename, txtAdText, txtAdURL, txtAdTitle, txtTitle As String
+        Dim ImageFilename, txtAdText, txtAdTitle As String
         ImageFilename = GetImageFilename()
         txtAdText = ReadFromIniFile("txtAdText")
-        txtAdURL = ReadFromIniFile("txtAdURL")
         txtAdTitle = ReadFromIniFile("txtAdTitle")
-        txtTitle = ReadFromIniFile("txtTitle")
 
         ' Image.FromFile keeps the picture file locked while the image is in use.
         If ImageFilename <> "" Then _

@@ -1,8 +1,6 @@
 Public Class Init
 
     Private Sub Init_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim ImageFilename As String
-
         ' AppType picks the window below. Types 1 and 2 fill the builder and type 3 shows the ad
         ' window.
         AppType = 2
@@ -11,7 +9,6 @@ Public Class Init
         ' paths from it. It follows the working directory, which is not necessarily the program
         ' folder.
         SaveDir = AppDir
-        ImageFilename = GetImageFilename()
 
         Select Case AppType
             Case 1
