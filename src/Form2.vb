@@ -69,17 +69,15 @@ Public Class Form2
 
     Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        Dim ImageFilename, txtAdText, txtAdTitle As String
+        Dim ImageFilename As String
         ImageFilename = GetImageFilename()
-        txtAdText = ReadFromIniFile("txtAdText")
-        txtAdTitle = ReadFromIniFile("txtAdTitle")
 
         ' Image.FromFile keeps the picture file locked while the image is in use.
         If ImageFilename <> "" Then _
             pctAdImage.Image = System.Drawing.Image.FromFile(ImageFilename)
 
-        rtxtAdText.Text = txtAdText
-        rtxtTitle.Text = txtAdTitle
+        rtxtAdText.Text = ReadFromIniFile("txtAdText")
+        rtxtTitle.Text = ReadFromIniFile("txtAdTitle")
 
     End Sub
 

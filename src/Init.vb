@@ -20,24 +20,14 @@ Public Class Init
                     .GroupBox1.BackColor = System.Drawing.Color.FromArgb(&HFFFFF8E8)
                     .GroupBox2.BackColor = System.Drawing.Color.FromArgb(&HFFFFF8E8)
 
-                    Dim txtTitle, txtAdTitle, txtDownloadURL, txtOsusumeURL, txtPopupURL, txtAdText, lblAdImage, txtAdURL As String
-                    txtTitle = ReadFromIniFile("txtTitle")
-                    txtAdTitle = ReadFromIniFile("txtAdTitle")
-                    txtDownloadURL = ReadFromIniFile("txtDownloadURL")
-                    txtOsusumeURL = ReadFromIniFile("txtOsusumeURL")
-                    txtPopupURL = ReadFromIniFile("txtPopupURL")
-                    txtAdText = ReadFromIniFile("txtAdText")
-                    lblAdImage = ReadFromIniFile("lblAdImage")
-                    txtAdURL = ReadFromIniFile("txtAdURL")
-
-                    .txtTitle.Text = txtTitle
-                    .txtAdTitle.Text = txtAdTitle
-                    .txtDownloadURL.Text = txtDownloadURL
-                    .txtOsusumeURL.Text = txtOsusumeURL
-                    .txtPopupURL.Text = txtPopupURL
-                    .txtAdText.Text = txtAdText
-                    .lblAdImage.Text = lblAdImage
-                    .txtAdURL.Text = txtAdURL
+                    .txtTitle.Text = ReadFromIniFile("txtTitle")
+                    .txtAdTitle.Text = ReadFromIniFile("txtAdTitle")
+                    .txtDownloadURL.Text = ReadFromIniFile("txtDownloadURL")
+                    .txtOsusumeURL.Text = ReadFromIniFile("txtOsusumeURL")
+                    .txtPopupURL.Text = ReadFromIniFile("txtPopupURL")
+                    .txtAdText.Text = ReadFromIniFile("txtAdText")
+                    .lblAdImage.Text = ReadFromIniFile("lblAdImage")
+                    .txtAdURL.Text = ReadFromIniFile("txtAdURL")
 
                     ' Only the exact text "True" selects opening the address. Anything else,
                     ' including a missing key, selects download.
@@ -60,28 +50,18 @@ Public Class Init
                     .GroupBox1.BackColor = System.Drawing.Color.FromArgb(&HFFC8D2E6)
                     .GroupBox2.BackColor = System.Drawing.Color.FromArgb(&HFFC8D2E6)
 
-                    Dim txtTitle, txtAdTitle, txtDownloadURL, txtOsusumeURL, txtPopupURL, txtAdText, lblAdImage, txtAdURL As String
-                    txtTitle = ReadFromIniFile("txtTitle")
-                    txtAdTitle = ReadFromIniFile("txtAdTitle")
-                    txtDownloadURL = ReadFromIniFile("txtDownloadURL")
-                    txtOsusumeURL = ReadFromIniFile("txtOsusumeURL")
-                    txtPopupURL = ReadFromIniFile("txtPopupURL")
-                    txtAdText = ReadFromIniFile("txtAdText")
-                    lblAdImage = ReadFromIniFile("lblAdImage")
-                    txtAdURL = ReadFromIniFile("txtAdURL")
-
-                    .txtTitle.Text = txtTitle
-                    .txtAdTitle.Text = txtAdTitle
-                    .txtDownloadURL.Text = txtDownloadURL
+                    .txtTitle.Text = ReadFromIniFile("txtTitle")
+                    .txtAdTitle.Text = ReadFromIniFile("txtAdTitle")
+                    .txtDownloadURL.Text = ReadFromIniFile("txtDownloadURL")
                     ' Type B shows the saved download settings but locks them. The address box,
                     ' both radio buttons and gboDLBtn are filled and then disabled.
                     .maskDownloadURL.Visible = True
                     .txtDownloadURL.Enabled = False
-                    .txtOsusumeURL.Text = txtOsusumeURL
-                    .txtPopupURL.Text = txtPopupURL
-                    .txtAdText.Text = txtAdText
-                    .lblAdImage.Text = lblAdImage
-                    .txtAdURL.Text = txtAdURL
+                    .txtOsusumeURL.Text = ReadFromIniFile("txtOsusumeURL")
+                    .txtPopupURL.Text = ReadFromIniFile("txtPopupURL")
+                    .txtAdText.Text = ReadFromIniFile("txtAdText")
+                    .lblAdImage.Text = ReadFromIniFile("lblAdImage")
+                    .txtAdURL.Text = ReadFromIniFile("txtAdURL")
 
                     If ReadFromIniFile("rdoOpenURL") = "True" Then
                         .rdoOpenURL.Checked = True
