@@ -129,9 +129,7 @@ Module Module1
     Function EncodeString(ByVal str As String) As String
         ' The UTF-8 used here must match DecodeString, or non-ASCII text comes back garbled.
         Dim bytes As Byte() = System.Text.Encoding.UTF8.GetBytes(str)
-        Dim encodedStr As String = _
-            System.Convert.ToBase64String(bytes)
-        Return encodedStr
+        Return System.Convert.ToBase64String(bytes)
     End Function
 
     '機能：文字列をBase64から戻す
@@ -140,9 +138,7 @@ Module Module1
     '備考：
     Function DecodeString(ByVal str As String) As String
         Dim bytes As Byte() = System.Convert.FromBase64String(str)
-        Dim decodedStr As String = _
-            System.Text.Encoding.UTF8.GetString(bytes)
-        Return decodedStr
+        Return System.Text.Encoding.UTF8.GetString(bytes)
     End Function
 
     'メソッド
